@@ -44,13 +44,12 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Timer1.Enabled = True
 
-        ' 0 and 1 convert implicitly to False and True.
-        Button1.Visible = 0
-        Button2.Visible = 1
+        Button1.Visible = False
+        Button2.Visible = True
         Timer1.Stop()
         Timer1.Enabled = True
-        Button2.Visible = 0
-        Button3.Visible = 1
+        Button2.Visible = False
+        Button3.Visible = True
 
 
     End Sub
